@@ -249,8 +249,8 @@ Public Class myNotifyWindows
 
             ' Display first windows on click
             AddHandler _nMyNotifyWindowsForm.Click, AddressOf ShowMe
-            ' Only the form, the image label and the text label get the handler; clicks on the
-            ' split container panels themselves do nothing.
+            AddHandler _nMySplitContainer.Panel1.Click, AddressOf ShowMe
+            AddHandler _nMySplitContainer.Panel2.Click, AddressOf ShowMe
             AddHandler _nImage.Click, AddressOf ShowMe
             AddHandler _nNotifyText.Click, AddressOf ShowMe
         End If

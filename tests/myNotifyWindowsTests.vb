@@ -40,11 +40,15 @@ Public Class myNotifyWindowsTests
         Assert.Single(Popups())
         Assert.False(vFirst.Visible)
 
+        'On its text, then on a panel, a click shows the first form and closes the popup
         vNotify.showMeOnClic = True
-        vNotify.Show()
-        Click(Body(Popups()(1)).Panel2.Controls(0))
-        Assert.True(vFirst.Visible)
-        Assert.Equal(FormWindowState.Normal, vFirst.WindowState)
-        Assert.Single(Popups())
+        For Each vTarget As Func(Of SplitContainer, Control) In {Function(b) b.Panel2.Controls(0), Function(b) b.Panel1}
+            vFirst.Hide()
+            vNotify.Show()
+            Click(vTarget(Body(Popups()(1))))
+            Assert.True(vFirst.Visible)
+            Assert.Equal(FormWindowState.Normal, vFirst.WindowState)
+            Assert.Single(Popups())
+        Next
     End Sub
 End Class
