@@ -5,7 +5,7 @@ Public Class myNotifyWindows
     Private _nWidth As Integer = 220
     Private _nHeight As Integer = 70
     Private _nMarginS As Integer = 0
-    Private _nMyBorderStyle As FormBorderStyle = FormBorderStyle.FixedToolWindow
+    Private _nMyBorderStyle As FormBorderStyle = FormBorderStyle.None
     Private _nCompteurNotify As Timer
     Private _nShowDelay As Integer = 2000
     Private _nNotifyText As Label
@@ -133,8 +133,7 @@ Public Class myNotifyWindows
         End Set
     End Property
 
-    'This is displaying not Working , Don't know why ; but the Propertie is well taken in
-    'account we can use popup with different display style
+    'Border style of the popup, none by default; with a border the popup shows its title and icon
     Public Property borderStyle() As FormBorderStyle
         Get
             Return _nMyBorderStyle
@@ -215,7 +214,7 @@ Public Class myNotifyWindows
             .ShowInTaskbar = False
             .ShowIcon = _nShowIcon
             .Icon = _nIcon
-            .FormBorderStyle = FormBorderStyle.None
+            .FormBorderStyle = _nMyBorderStyle
             ' Horizontal placement uses the full screen width, not the working area. Example:
             ' 1920 wide with Width 220 gives Left = 1920 - 220 - 5 = 1695.
             .Left = My.Computer.Screen.Bounds.Width - _nWidth - 5
@@ -239,6 +238,8 @@ Public Class myNotifyWindows
         ' ms.
         _nCompteurNotify.Interval = _nShowDelay
         _nCompteurNotify.Enabled = True
+        _nCompteurNotify.Tag = _nMyNotifyWindowsForm
+        _nMyNotifyWindowsForm.Tag = _nCompteurNotify
 
         ' The first Tick closes the popup, and Close disposes the timer, so it never fires
         ' twice.
@@ -258,9 +259,10 @@ Public Class myNotifyWindows
 
     'Close and dispose the popup by disposing the timer.
     Private Sub Close(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim vForm As Form = If(TypeOf sender Is Timer, sender.Tag, sender.FindForm())
         ' The timer is disposed before the form so no further Tick reaches a disposed form.
-        _nCompteurNotify.Dispose()
-        _nMyNotifyWindowsForm.Dispose()
+        vForm.Tag.Dispose()
+        vForm.Dispose()
     End Sub
 
     'Call the first Form in the application and Activate it

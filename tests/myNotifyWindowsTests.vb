@@ -3,9 +3,10 @@ Public Class myNotifyWindowsTests
 
     <Fact>
     Public Sub OpensWithItsTextAtTheBottomRight()
-        Dim vNotify As New monCRMessenger.myNotifyWindows With {.Text = "Bonjour"}
+        Dim vNotify As New monCRMessenger.myNotifyWindows With {.Text = "Bonjour", .borderStyle = FormBorderStyle.FixedToolWindow}
         vNotify.Show()
         Dim vPopup As Form = Popups().Single()
+        Assert.Equal(FormBorderStyle.FixedToolWindow, vPopup.FormBorderStyle)
         Assert.Equal(Screen.PrimaryScreen.Bounds.Width - vPopup.Width - 5, vPopup.Left)
         Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height - vPopup.Height - 5, vPopup.Top)
         Assert.Equal("Bonjour", Body(vPopup).Panel2.Controls(0).Text)
@@ -24,7 +25,8 @@ Public Class myNotifyWindowsTests
     Public Sub ClosesAfterShowDelay()
         Dim vNotify As New monCRMessenger.myNotifyWindows With {.showDelay = 200}
         vNotify.Show()
-        Assert.Single(Popups())
+        vNotify.Show()
+        Assert.Equal(2, Popups().Count)
         Pump(1000)
         Assert.Empty(Popups())
     End Sub
@@ -45,10 +47,12 @@ Public Class myNotifyWindowsTests
         For Each vTarget As Func(Of SplitContainer, Control) In {Function(b) b.Panel2.Controls(0), Function(b) b.Panel1}
             vFirst.Hide()
             vNotify.Show()
-            Click(vTarget(Body(Popups()(1))))
+            vNotify.Show()
+            Dim vOpen As List(Of Form) = Popups()
+            Click(vTarget(Body(vOpen(1))))
             Assert.True(vFirst.Visible)
             Assert.Equal(FormWindowState.Normal, vFirst.WindowState)
-            Assert.Single(Popups())
+            Assert.Equal(vOpen.Where(Function(f) f IsNot vOpen(1)), Popups())
         Next
     End Sub
 End Class
